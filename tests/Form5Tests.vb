@@ -9,7 +9,7 @@ Imports Xunit
 Public Class Form5Tests
     Implements IDisposable
 
-    ' Each file with the left (clean copy) and right (backup) button that restore it.
+    ' Each file, the left (clean copy) and right (backup) buttons that restore it, and its clean copy's box.
     Private Shared ReadOnly Jobs As String()() = {
         New String() {"vehicles.ide", "Button1", "Button7", "vehicles"},
         New String() {"handling.cfg", "Button2", "Button8", "handling"},
