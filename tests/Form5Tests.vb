@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Xunit
-
 ''' <summary>
 ''' Drives a real Form5 on the screen, started in a temporary folder that holds data\, through its
 ''' own buttons. The message box each click opens is closed by a timer, which keeps its title.
